@@ -1303,7 +1303,7 @@ Partial Class frm_rtol_main
         'frm_rtol_main
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(898, 488)
         Me.Controls.Add(Me.WebBrowser1)

@@ -81,7 +81,8 @@ Module mdl_test_harness
                     If oHandlers(i).Key.IsInstanceOfType(f) Then
                         Dim a As Action(Of Form) = oHandlers(i).Value
                         oHandlers.RemoveAt(i)
-                        a(f)
+                        ' Runs after this tick, so the timer goes on closing the boxes a opens.
+                        f.BeginInvoke(New Action(Sub() a(f)))
                         Exit For
                     End If
                 Next
