@@ -232,6 +232,7 @@ Public Class V_Orderform1
         End If
         BasMail = BasMail & vbNewLine
         BasMail = BasMail & sLX_OrderAssistant(36) & vbNewLine
+        If iOA_Payment = 2 Then dOA_GP = dOA_GP + dOA_NN
         ' The amount is written with two decimals using the current culture's separator. 50
         ' becomes "50.00" or "50,00".
         BasMail = BasMail & "EUR " & dOA_GP.ToString("0.00") & vbNewLine & vbNewLine
@@ -245,7 +246,6 @@ Public Class V_Orderform1
                 sPayment = Replace(sLX_OrderAssistant(19), "#1", sVC_NN)
                 sPayment = Replace(sPayment, "#2", sVC_Post)
                 BasMail = BasMail & sPayment & vbNewLine
-                dOA_GP = dOA_GP + dOA_NN
             Case 3 'auf Rechnung
                 BasMail = BasMail & sLX_OrderAssistant(21) & vbNewLine
         End Select

@@ -18,7 +18,6 @@ Module mdl_test_harness
     ' A profile of the test run's own: the program keeps its files below XDG_CONFIG_HOME\LORMELIN.
     Public ReadOnly sConfigHome As String = Path.Combine(Path.GetTempPath(), "evtatro-tests-" & Process.GetCurrentProcess().Id)
     Public ReadOnly sProfile As String = Path.Combine(sConfigHome, "LORMELIN")
-    Public ReadOnly sOpenLog As String = Path.Combine(sConfigHome, "opened.log")
 
     ' Title and text of every message box, in order.
     Public ReadOnly lMessages As New List(Of String)
@@ -36,7 +35,6 @@ Module mdl_test_harness
             If oUiThread Is Nothing Then
                 Directory.CreateDirectory(sConfigHome)
                 Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", sConfigHome)
-                Environment.SetEnvironmentVariable("XDG_OPEN_LOG", sOpenLog)
                 oUiThread = New Thread(AddressOf Ui_Loop)
                 oUiThread.IsBackground = True
                 oUiThread.SetApartmentState(ApartmentState.STA)
@@ -74,9 +72,8 @@ Module mdl_test_harness
                 oClosed.Add(f)
                 lMessages.Add(f.Text & "|" & MessageText(f))
                 f.Close()
-            ElseIf TypeOf f Is frm_evtatro_intro Then
-                bIntroSeen = True
             Else
+                If TypeOf f Is frm_evtatro_intro Then bIntroSeen = True
                 For i As Integer = 0 To oHandlers.Count - 1
                     If oHandlers(i).Key.IsInstanceOfType(f) Then
                         Dim a As Action(Of Form) = oHandlers(i).Value
@@ -137,6 +134,7 @@ Module mdl_test_harness
         Thread.CurrentThread.CurrentCulture = New CultureInfo(sCulture)
         bIntroSeen = False
         lMessages.Clear()
+        If Main.Visible Then Program_Stop()
         Main.Show()
         Application.DoEvents()
         Return Main
