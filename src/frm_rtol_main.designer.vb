@@ -433,6 +433,7 @@ Partial Class frm_rtol_main
         '
         Me.ts_SharewareLabel.ForeColor = System.Drawing.Color.Firebrick
         Me.ts_SharewareLabel.Name = "ts_SharewareLabel"
+        Me.ts_SharewareLabel.Overflow = System.Windows.Forms.ToolStripItemOverflow.Never
         Me.ts_SharewareLabel.Size = New System.Drawing.Size(120, 22)
         Me.ts_SharewareLabel.Text = "_Shareware-Version"
         '
