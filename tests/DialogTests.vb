@@ -192,7 +192,7 @@ Public Class DialogTests
                  Assert.Equal({sLX_MSG(101, 1), sLX_MSG(102, 1), sLX_MSG(103, 1)}, Message_Titles())
                  Assert.True(bShareware)
                  Assert.False(bRegSuccess)
-                 Assert.True(f.ts_Activate.Visible)
+                 Assert.True(f.ts_Activate.Available And f.ms_Help_Activate.Available)
                  Assert.False(File.Exists(Path.Combine(sProfile, "FitSelector", "rfsreg.ini")))
                  Program_Stop()
              End Sub)
