@@ -13,7 +13,6 @@ Partial Public Class frm_rtol_main
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim g As Graphics = e.Graphics
-        Try
             Dim x As Integer = e.MarginBounds.Left ' first x position on page
             Dim y As Integer = e.MarginBounds.Top ' first y position on page
             Dim rect As Rectangle
@@ -247,7 +246,7 @@ Partial Public Class frm_rtol_main
 
                 Dim lvItem As ListViewItem
                 ' With no row selected, the sub leaves here. Everything drawn so far stays on the
-                ' page, the four clearance rows are left out, and the Finally block still runs.
+                ' page and the four clearance rows are left out.
                 If ListView1.SelectedItems.Count > 0 Then
                     lvItem = ListView1.SelectedItems(0)
                 Else
@@ -278,13 +277,6 @@ Partial Public Class frm_rtol_main
                 text = lvItem.SubItems(4).Text & " mm"
                 g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 290)
             End Using
-
-        Finally
-            ' This runs on every exit path, including the early Exit Sub when no row is selected.
-            If g IsNot Nothing Then
-                g.Dispose()
-            End If
-        End Try
 
     End Sub
 

@@ -111,6 +111,36 @@ Public Class FitTests
     End Sub
 
     <Fact>
+    Public Sub Print_SendsOnePageToPrinterAndLeavesItsGraphics()
+        OnUi(Sub()
+                 Profile_Clear()
+                 Dim f = Program_Start()
+                 Select_Fit(f, "8", "H7/g6")
+                 Dim sFile As String = Path.Combine(sConfigHome, "print.ps")
+                 f.PrintDocument1.PrinterSettings.PrintToFile = True
+                 f.PrintDocument1.PrinterSettings.PrintFileName = sFile
+                 ' Runs after the program's handler: the printer's Graphics must still be usable.
+                 Dim sDpi As Single = 0
+                 AddHandler f.PrintDocument1.PrintPage, Sub(s, e) sDpi = e.Graphics.DpiX
+                 ' Mono shows the print dialog as a form of its own; its OK button confirms it.
+                 Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+                 AddHandler t.Tick, Sub()
+                                        Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Visible AndAlso o.GetType().Name = "DialogForm")
+                                        If d Is Nothing Then Return
+                                        t.Stop()
+                                        DirectCast(d.AcceptButton, Button).PerformClick()
+                                    End Sub
+                 t.Start()
+                 f.ms_File_Print.PerformClick()
+                 t.Dispose()
+                 Assert.True(sDpi > 0)
+                 Assert.Contains("%%Pages: 1", File.ReadAllText(sFile))
+                 Assert.Empty(lMessages)
+                 Program_Stop()
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub QuickInfo_ShowsHoleThenShaftClass()
         OnUi(Sub()
                  Profile_Clear()
