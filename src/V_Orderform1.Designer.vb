@@ -106,6 +106,7 @@ Partial Class V_Orderform1
         Me.btn_Info.TabIndex = 10
         Me.btn_Info.Text = "_Info"
         Me.btn_Info.UseVisualStyleBackColor = True
+        Me.btn_Info.BackColor = System.Drawing.SystemColors.Control
         '
         'btn_OrderForm
         '
@@ -117,6 +118,7 @@ Partial Class V_Orderform1
         Me.btn_OrderForm.TabIndex = 9
         Me.btn_OrderForm.Text = "_Bestellformular"
         Me.btn_OrderForm.UseVisualStyleBackColor = True
+        Me.btn_OrderForm.BackColor = System.Drawing.SystemColors.Control
         '
         'btn_PriceList
         '
@@ -128,6 +130,7 @@ Partial Class V_Orderform1
         Me.btn_PriceList.TabIndex = 8
         Me.btn_PriceList.Text = "_Preisliste"
         Me.btn_PriceList.UseVisualStyleBackColor = True
+        Me.btn_PriceList.BackColor = System.Drawing.SystemColors.Control
         '
         'btn_Mail
         '
@@ -139,6 +142,7 @@ Partial Class V_Orderform1
         Me.btn_Mail.TabIndex = 7
         Me.btn_Mail.Text = "_e-mail erstellen"
         Me.btn_Mail.UseVisualStyleBackColor = True
+        Me.btn_Mail.BackColor = System.Drawing.SystemColors.Control
         '
         'btn_Exit
         '
@@ -151,6 +155,7 @@ Partial Class V_Orderform1
         Me.btn_Exit.TabIndex = 6
         Me.btn_Exit.Text = "_Abbrechen"
         Me.btn_Exit.UseVisualStyleBackColor = True
+        Me.btn_Exit.BackColor = System.Drawing.SystemColors.Control
         '
         'Panel_ButtonbarTopbar
         '
@@ -682,7 +687,7 @@ Partial Class V_Orderform1
         'V_Orderform1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.btn_Exit
         Me.ClientSize = New System.Drawing.Size(710, 595)
         Me.Controls.Add(Me.Panel_Buttonbar)

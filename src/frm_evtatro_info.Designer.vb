@@ -333,7 +333,7 @@ Partial Class frm_evtatro_info
         '
         Me.AcceptButton = Me.btn_OK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(356, 334)
         Me.Controls.Add(Me.btn_OK)
         Me.Controls.Add(Me.Panel3)

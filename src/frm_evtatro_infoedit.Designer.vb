@@ -74,6 +74,7 @@ Partial Class frm_evtatro_infoedit
         Me.btn_Cancel.TabIndex = 0
         Me.btn_Cancel.Text = "_Abbrechen"
         Me.btn_Cancel.UseVisualStyleBackColor = True
+        Me.btn_Cancel.BackColor = System.Drawing.SystemColors.Control
         '
         'Xlbl_Examples
         '
@@ -149,7 +150,7 @@ Partial Class frm_evtatro_infoedit
         '
         'btn_Apply
         '
-        Me.btn_Apply.BackColor = System.Drawing.Color.Transparent
+        Me.btn_Apply.BackColor = System.Drawing.SystemColors.Control
         Me.btn_Apply.Image = My.Resources.Resources.accept_161
         Me.btn_Apply.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_Apply.Location = New System.Drawing.Point(307, 10)
@@ -162,7 +163,7 @@ Partial Class frm_evtatro_infoedit
         'frm_evtatro_infoedit
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Black
         Me.CancelButton = Me.btn_Cancel
         Me.ClientSize = New System.Drawing.Size(432, 260)

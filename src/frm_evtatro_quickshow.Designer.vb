@@ -101,7 +101,7 @@ Partial Class frm_evtatro_quickshow
         '
         'btn_OK
         '
-        Me.btn_OK.BackColor = System.Drawing.Color.Transparent
+        Me.btn_OK.BackColor = System.Drawing.SystemColors.Control
         Me.btn_OK.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btn_OK.Image = My.Resources.Resources.accept_161
         Me.btn_OK.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -560,7 +560,7 @@ Partial Class frm_evtatro_quickshow
         'frm_evtatro_quickshow
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Black
         Me.CancelButton = Me.btn_OK
         Me.ClientSize = New System.Drawing.Size(328, 409)

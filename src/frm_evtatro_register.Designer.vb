@@ -180,7 +180,7 @@ Partial Class frm_evtatro_register
         '
         'btn_Apply
         '
-        Me.btn_Apply.BackColor = System.Drawing.Color.Transparent
+        Me.btn_Apply.BackColor = System.Drawing.SystemColors.Control
         Me.btn_Apply.Image = My.Resources.Resources.accept_161
         Me.btn_Apply.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_Apply.Location = New System.Drawing.Point(203, 10)
@@ -201,6 +201,7 @@ Partial Class frm_evtatro_register
         Me.btn_Exit.TabIndex = 1
         Me.btn_Exit.Text = "_Abbrechen"
         Me.btn_Exit.UseVisualStyleBackColor = True
+        Me.btn_Exit.BackColor = System.Drawing.SystemColors.Control
         '
         'Panel2
         '
@@ -248,7 +249,7 @@ Partial Class frm_evtatro_register
         '
         Me.AcceptButton = Me.btn_Apply
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Black
         Me.CancelButton = Me.btn_Exit
         Me.ClientSize = New System.Drawing.Size(324, 169)

@@ -136,10 +136,11 @@ Partial Class frm_evtatro_settings
         Me.btn_Cancel.TabIndex = 0
         Me.btn_Cancel.Text = "_Abbrechen"
         Me.btn_Cancel.UseVisualStyleBackColor = True
+        Me.btn_Cancel.BackColor = System.Drawing.SystemColors.Control
         '
         'btn_Apply
         '
-        Me.btn_Apply.BackColor = System.Drawing.Color.Transparent
+        Me.btn_Apply.BackColor = System.Drawing.SystemColors.Control
         Me.btn_Apply.Image = My.Resources.Resources.accept_161
         Me.btn_Apply.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btn_Apply.Location = New System.Drawing.Point(307, 10)
@@ -152,7 +153,7 @@ Partial Class frm_evtatro_settings
         'frm_evtatro_settings
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Black
         Me.CancelButton = Me.btn_Cancel
         Me.ClientSize = New System.Drawing.Size(432, 170)

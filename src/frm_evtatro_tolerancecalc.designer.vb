@@ -107,6 +107,7 @@ Partial Class frm_evtatro_tolerancecalc
         Me.btn_Cancel.TabStop = False
         Me.btn_Cancel.Text = "_Abbrechen"
         Me.btn_Cancel.UseVisualStyleBackColor = True
+        Me.btn_Cancel.BackColor = System.Drawing.SystemColors.Control
         '
         'btn_Calc
         '
@@ -119,6 +120,7 @@ Partial Class frm_evtatro_tolerancecalc
         Me.btn_Calc.TabStop = False
         Me.btn_Calc.Text = "_Berechnung"
         Me.btn_Calc.UseVisualStyleBackColor = True
+        Me.btn_Calc.BackColor = System.Drawing.SystemColors.Control
         '
         'Panel_ButtonbarTopbar
         '
@@ -601,7 +603,7 @@ Partial Class frm_evtatro_tolerancecalc
         '
         Me.AcceptButton = Me.btn_Calc
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Black
         Me.CancelButton = Me.btn_Cancel
         Me.ClientSize = New System.Drawing.Size(325, 332)

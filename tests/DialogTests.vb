@@ -10,6 +10,27 @@ Public Class DialogTests
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' The controls of d a person clicks, types into or picks from that reach outside its client area,
+    ''' and the buttons whose caption is painted in their own background colour.
+    ''' </summary>
+    Private Shared Function Layout_Faults(ByVal d As Form) As List(Of String)
+        Dim lFaults As New List(Of String)
+        Dim lControls As New List(Of Control)(d.Controls.Cast(Of Control))
+        Dim i As Integer = 0
+        While i < lControls.Count
+            Dim c As Control = lControls(i)
+            i += 1
+            lControls.AddRange(c.Controls.Cast(Of Control))
+            If Not c.Visible OrElse Not (TypeOf c Is ButtonBase OrElse TypeOf c Is TextBoxBase OrElse TypeOf c Is ListControl) Then Continue While
+            If Not d.ClientRectangle.Contains(d.RectangleToClient(c.Parent.RectangleToScreen(c.Bounds))) Then lFaults.Add(d.Name & "." & c.Name & " outside")
+            ' Mono paints a button in its BackColor, a transparent one in its parent's.
+            Dim cBack As Drawing.Color = If(c.BackColor.A = 0, c.Parent.BackColor, c.BackColor)
+            If TypeOf c Is Button AndAlso cBack.ToArgb() = c.ForeColor.ToArgb() Then lFaults.Add(d.Name & "." & c.Name & " unreadable")
+        End While
+        Return lFaults
+    End Function
+
     Private Shared Function Results(ByVal t As frm_evtatro_tolerancecalc) As String()
         Return {t.RLabel_Result1.Text, t.RLabel_Result2.Text, t.RLabel_Result3.Text}
     End Function
@@ -249,6 +270,25 @@ Public Class DialogTests
                      lColors.Add(f.ts_SharewareLabel.ForeColor)
                  End While
                  Assert.Equal({Drawing.Color.Firebrick, Drawing.Color.Red}.ToHashSet(), lColors)
+                 Program_Stop()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Dialogs_ShowTheirControlsInsideWithReadableButtons()
+        OnUi(Sub()
+                 Profile_Clear()
+                 Dim f = Program_Start()
+                 Dim lFaults As New List(Of String)
+                 Dialog_Run(Of V_Orderform1)(Sub() f.ms_Help_OrderForm.PerformClick(), Sub(d) lFaults.AddRange(Layout_Faults(d)))
+                 Dialog_Run(Of frm_evtatro_info)(Sub() f.ms_Help_Info.PerformClick(), Sub(d) lFaults.AddRange(Layout_Faults(d)))
+                 Dialog_Run(Of frm_evtatro_infoedit)(Sub() f.btn_InfoEdit.PerformClick(), Sub(d) lFaults.AddRange(Layout_Faults(d)))
+                 Dialog_Run(Of frm_evtatro_intro)(Sub() f.ms_Help_Intro.PerformClick(), Sub(d) lFaults.AddRange(Layout_Faults(d)))
+                 Dialog_Run(Of frm_evtatro_quickshow)(Sub() f.ms_Extras_QuickInfo.PerformClick(), Sub(d) lFaults.AddRange(Layout_Faults(d)))
+                 Dialog_Run(Of frm_evtatro_register)(Sub() f.ms_Help_Activate.PerformClick(), Sub(d) lFaults.AddRange(Layout_Faults(d)))
+                 Dialog_Run(Of frm_evtatro_settings)(Sub() f.ms_Settings_Settings.PerformClick(), Sub(d) lFaults.AddRange(Layout_Faults(d)))
+                 Dialog_Run(Of frm_evtatro_tolerancecalc)(Sub() f.ms_Extras_ToleranceCalc.PerformClick(), Sub(d) lFaults.AddRange(Layout_Faults(d)))
+                 Assert.Empty(lFaults)
                  Program_Stop()
              End Sub)
     End Sub
