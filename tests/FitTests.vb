@@ -123,16 +123,8 @@ Public Class FitTests
                  Dim sDpi As Single = 0
                  AddHandler f.PrintDocument1.PrintPage, Sub(s, e) sDpi = e.Graphics.DpiX
                  ' Mono shows the print dialog as a form of its own; its OK button confirms it.
-                 Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-                 AddHandler t.Tick, Sub()
-                                        Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Visible AndAlso o.GetType().Name = "DialogForm")
-                                        If d Is Nothing Then Return
-                                        t.Stop()
-                                        DirectCast(d.AcceptButton, Button).PerformClick()
-                                    End Sub
-                 t.Start()
-                 f.ms_File_Print.PerformClick()
-                 t.Dispose()
+                 Dialog_Run(GetType(CommonDialog).GetNestedType("DialogForm", Reflection.BindingFlags.NonPublic),
+                            Sub() f.ms_File_Print.PerformClick(), Sub(d) DirectCast(d.AcceptButton, Button).PerformClick())
                  Assert.True(sDpi > 0)
                  Assert.Contains("%%Pages: 1", File.ReadAllText(sFile))
                  Assert.Empty(lMessages)

@@ -99,22 +99,27 @@ Module mdl_test_harness
     ''' closed unless a closed it.
     ''' </summary>
     Sub Dialog_Run(Of T As Form)(ByVal oOpen As Action, ByVal a As Action(Of T))
+        Dialog_Run(GetType(T), oOpen, Sub(f) a(DirectCast(f, T)))
+    End Sub
+
+    ''' <summary>As above, for a dialog whose class the test can only name by its Type.</summary>
+    Sub Dialog_Run(ByVal oType As Type, ByVal oOpen As Action, ByVal a As Action(Of Form))
         Dim oErr As Exception = Nothing
         Dim bRan As Boolean = False
-        oHandlers.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T),
+        oHandlers.Add(New KeyValuePair(Of Type, Action(Of Form))(oType,
             Sub(f As Form)
                 bRan = True
                 Try
-                    a(DirectCast(f, T))
+                    a(f)
                 Catch ex As Exception
                     oErr = ex
                 End Try
                 If f.Visible Then f.Close()
             End Sub))
         oOpen()
-        oHandlers.RemoveAll(Function(h) h.Key Is GetType(T))
+        oHandlers.RemoveAll(Function(h) h.Key Is oType)
         If oErr IsNot Nothing Then ExceptionDispatchInfo.Capture(oErr).Throw()
-        Assert.True(bRan, GetType(T).Name & " was not shown")
+        Assert.True(bRan, oType.Name & " was not shown")
     End Sub
 
     ''' <summary>The main window, as the application framework's default instance.</summary>
