@@ -32,9 +32,8 @@ Public Class V_Orderform1
             txt_Register.Text = sOA_Register
         Else
             ComboBox_Country.SelectedItem = "Deutschland"
-            ' "Herr" matches an item only when sLanguage is "ger". Otherwise the list holds "Mr."
-            ' and "Mrs.".
-            ComboBox_Anrede.SelectedItem = "Herr"
+            ' The list holds "Herr" and "Frau" when sLanguage is "ger", otherwise "Mr." and "Mrs.".
+            ComboBox_Anrede.SelectedItem = IIf(sLanguage = "ger", "Herr", "Mr.")
             txt_Company.Text = ""
             txt_Vorname.Text = ""
             txt_Name.Text = ""
@@ -111,19 +110,20 @@ Public Class V_Orderform1
         If txt_Anz.Text = "" Then txt_Anz.Text = "0"
         If txt_UAnz.Text = "" Then txt_UAnz.Text = "0"
 
-        ' CInt throws on text that is not a number. Only the empty case is turned into "0" above.
-        dOA_LicAnz = CInt(txt_Anz.Text)
-        dOA_ULicAnz = CInt(txt_UAnz.Text)
+        ' Val reads the leading number of the text and gives 0 for text that is not a number, so
+        ' such a quantity counts as 0, as an empty one does.
+        dOA_LicAnz = CInt(Val(txt_Anz.Text))
+        dOA_ULicAnz = CInt(Val(txt_UAnz.Text))
 
         ' MaxLength 3 limits typed input to 999, but text set from code can be longer, so the
-        ' limit is checked again here.
-        If (dOA_LicAnz > 999) Then
+        ' limit is checked again here. A negative quantity is refused as well.
+        If (dOA_LicAnz > 999) Or (dOA_LicAnz < 0) Then
             txt_Anz.Focus()
             txt_Anz.Select(0, Len(txt_Anz.Text))
             GoTo Mail_Exit
         End If
 
-        If (dOA_ULicAnz > 999) Then
+        If (dOA_ULicAnz > 999) Or (dOA_ULicAnz < 0) Then
             txt_UAnz.Focus()
             txt_UAnz.Select(0, Len(txt_UAnz.Text))
             GoTo Mail_Exit
@@ -296,10 +296,11 @@ Mail_Exit:
         End If
 
         If sBody.Length > 0 Then
-            ' Carriage returns and line feeds in the body are replaced by percent escapes so that
-            ' the line breaks stay inside the mailto URI. All other characters in subject and body
-            ' are passed on unchanged.
-            AddMailParam(sParam, "body=" & sBody.Replace(vbLf, "%0d").Replace(vbCr, "%0a")) 'body
+            ' Percent signs, ampersands, hashes, carriage returns and line feeds in the body are
+            ' replaced by percent escapes (the percent sign first) so that the text and its line
+            ' breaks stay inside the mailto URI. All other characters in subject and body are
+            ' passed on unchanged.
+            AddMailParam(sParam, "body=" & sBody.Replace("%", "%25").Replace("&", "%26").Replace("#", "%23").Replace(vbCr, "%0d").Replace(vbLf, "%0a")) 'body
         End If
 
         System.Diagnostics.Process.Start("mailto: " & sRecipient & sParam) 'will start his MailClient with Your own Message
@@ -330,10 +331,10 @@ Mail_Exit:
         If (Len(sOA_Name) > 0) And (txt_Register.Text = "") Then txt_Register.Text = sOA_Name
     End Sub
 
-    Private Sub ComboBox_Country_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Country.SelectedIndexChanged
-        ' Cash on delivery is offered only for "Deutschland". Any other country disables it and
-        ' falls back to prepayment, so a hidden choice cannot stay selected.
-        If ComboBox_Country.SelectedItem = "Deutschland" Then
+    Private Sub ComboBox_Country_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Country.SelectedIndexChanged, ComboBox_Country.TextChanged
+        ' Cash on delivery is offered only for "Deutschland", picked, typed or loaded. Any other
+        ' country disables it and falls back to prepayment, so a hidden choice cannot stay selected.
+        If ComboBox_Country.Text = "Deutschland" Then
             RadioButton2.Enabled = True
         Else
             RadioButton1.Checked = True

@@ -63,8 +63,8 @@ Public Class frm_evtatro_infoedit
     End Sub
 
     Private Sub txt_Properties_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Properties.KeyPress
-        ' Only characters found in sTXT_Info are typed; any other key, control keys included, is
-        ' dropped.
+        ' Only characters found in sTXT_Info are typed, Backspace and the clipboard shortcuts among
+        ' them; any other key, the other control keys included, is dropped.
         If InStr(sTXT_Info, e.KeyChar) = 0 Then e.Handled = True
     End Sub
 

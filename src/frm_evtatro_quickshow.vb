@@ -139,7 +139,7 @@ Public Class frm_evtatro_quickshow
                     comboPM.Items.Add(sWPM(i))
                 Next
 
-                If iQ_B_Index = 0 Then
+                If iQ_W_Index = 0 Then
                     comboPM.SelectedItem = "h6"
                 Else
                     comboPM.SelectedItem = sWPM(iQ_W_Index)

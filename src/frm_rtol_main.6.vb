@@ -43,6 +43,9 @@ Partial Public Class frm_rtol_main
         ' A zero span would divide by zero in the next step. The sub then leaves early and the
         ' PictureBox keeps its previous image.
         If lFaktor = 0 Then
+            Graf.Dispose()
+            largestPen.Dispose()
+            bmp.Dispose()
             Exit Sub
         End If
         ' Faktor aufs Pixelmaß umrechnen
@@ -262,17 +265,21 @@ Partial Public Class frm_rtol_main
 
         Graf.DrawString(sLX_GFX_Label(5) & " (" & dLV_Wert2.ToString("0.0") & ")", New Font("Arial", 7), Brushes.LightSteelBlue, rect014.X + 3, 2)
 
-        ' The new bitmap replaces the image shown before, and its size is fixed to the PictureBox
-        ' size at the time of drawing.
+        Graf.Dispose()
+        largestPen.Dispose()
+        ' The new bitmap replaces the image shown before, which is then disposed, and its size is
+        ' fixed to the PictureBox size at the time of drawing.
+        Dim bmpOld As Image = PictureBox1.Image
         PictureBox1.Image = bmp
+        If bmpOld IsNot Nothing Then bmpOld.Dispose()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The first tick runs at whatever interval the timer was given before. From then on it
         ' fires once per second.
         Timer1.Interval = 1000
-        Dim d As DateTime
-        Dim t As DateTime
+        Dim d As String
+        Dim t As String
         d = Now.ToLongDateString
         t = Now.ToLongTimeString
         ToolStripStatusLabel1.Text = d

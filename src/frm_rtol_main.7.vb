@@ -143,7 +143,7 @@ Partial Public Class frm_rtol_main
                 'Welle
                 text = lbl_W_Nennmass.Text
                 w = g.MeasureString(text, G_Font_B).Width
-                pos_W = (e.MarginBounds.Left + CInt((pw - h) / 2) + pw)
+                pos_W = (e.MarginBounds.Left + CInt((pw - w) / 2) + pw)
                 g.DrawString(text, G_Font_B, Brushes.Black, pos_W, e.MarginBounds.Top + 225)
             End Using
             '--------------------------------

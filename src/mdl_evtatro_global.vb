@@ -97,11 +97,12 @@ Module mdl_evtatro_global
     Public sProdKey, sXKey, sErfKey, sSerialNoReg As String
     Public iLKey, iPass, iRegErrNr As Integer
 
-    ' Characters the KeyPress filters let through; each holds Backspace (Chr(8)).
+    ' Characters the KeyPress filters let through; each holds Backspace (Chr(8)), sTXT_Info also
+    ' the copy, paste and cut shortcuts (Chr(3), Chr(22), Chr(24)).
     Public sTXT_KdName As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZÄÖÜabcdefghijklmnopqrstuvwxyzäöü0123456789 ,.&-+ß'" & Chr(8)
     Public sTXT_KdNr As String = "0123456789" & Chr(8)
     Public sTXT_Key As String = "ABCDEFGHIJKLMNOPQRSTVXYZabcdefghijklmnopqrstvxyz123456789" & Chr(8)
-    Public sTXT_Info As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZÄÖÜabcdefghijklmnopqrstuvwxyzäöüß0123456789 .,;:-+*/=()[]<>!?'""%&§$€°±Ø#_@" & Chr(8)
+    Public sTXT_Info As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZÄÖÜabcdefghijklmnopqrstuvwxyzäöüß0123456789 .,;:-+*/=()[]<>!?'""%&§$€°±Ø#_@" & Chr(8) & Chr(3) & Chr(22) & Chr(24)
 
     '########## Bestellassistent ##########
     Public sOA_KdNr, sOA_Company, sOA_Anrede, sOA_Vorname, sOA_Name, sOA_Street As String

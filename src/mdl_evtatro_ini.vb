@@ -388,8 +388,9 @@ Lab_00:
             For ii = 0 To 1
                 sLanguageBuffer(i, ii) = sDB_Field(i, ii)
                 ' A leading line feed (code 10) in the key column is dropped so headers compare
-                ' equal; column 0 must not be empty, since Asc of an empty string throws.
-                If ii = 0 And Asc(Mid(sLanguageBuffer(i, ii), 1, 1)) = 10 Then
+                ' equal; only column 0 reaches Asc, which throws on an empty string, so a text
+                ' column may be empty.
+                If ii = 0 AndAlso Asc(Mid(sLanguageBuffer(i, ii), 1, 1)) = 10 Then
                     sLanguageBuffer(i, ii) = Mid(sLanguageBuffer(i, ii), 2, Len(sLanguageBuffer(i, ii)) - 1)
                 End If
             Next
@@ -564,7 +565,7 @@ Lab_00:
         For i = 0 To iTolInfoCount
             For i1 = 0 To 3
                 sTolInfo(i, i1) = sDB_Field(i, i1)
-                If i1 = 0 And Asc(Mid(sTolInfo(i, i1), 1, 1)) = 10 Then
+                If i1 = 0 AndAlso Asc(Mid(sTolInfo(i, i1), 1, 1)) = 10 Then
                     sTolInfo(i, i1) = Mid(sTolInfo(i, i1), 2, Len(sTolInfo(i, i1)) - 1)
                 End If
             Next

@@ -127,6 +127,10 @@ Public Class DialogTests
 
                  Dialog_Run(Of frm_evtatro_infoedit)(Sub() f.btn_InfoEdit.PerformClick(),
                      Sub(d)
+                         ' The paste shortcut (Ctrl+V) passes the properties field's key filter.
+                         Dim k As New KeyPressEventArgs(Chr(22))
+                         GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(d.txt_Properties, {k})
+                         Assert.False(k.Handled)
                          d.txt_Properties.Text = " Enger Laufsitz "
                          d.txt_Examples.Text = "   "
                          d.btn_Apply.PerformClick()
@@ -144,6 +148,13 @@ Public Class DialogTests
                  Assert.Equal(2, File.ReadAllLines(sFile).Length)
                  Assert.EndsWith(": Kolben", f.txt_Info.Text)
                  Program_Stop()
+
+                 ' A note whose examples cell is empty still loads at the start.
+                 File.WriteAllText(sFile, "0" & vbTab & "H7/g6" & vbTab & "Enger Laufsitz" & vbTab & vbCrLf)
+                 f = Program_Start()
+                 FitTests.Select_Fit(f, "8", "H7/g6")
+                 Assert.StartsWith(sLX_Main_Header_Label_Buttons(22) & "H7/g6: Enger Laufsitz", f.txt_Info.Text)
+                 Program_Stop()
              End Sub)
     End Sub
 
@@ -156,6 +167,10 @@ Public Class DialogTests
                      Sub(o)
                          Assert.Equal({sLX_MSG(61, 1)}, Message_Titles())
                          Assert.Equal("EUR 39.00", o.lbl_GP1_Price.Text)
+                         ' A quantity that is not a number counts as none: the field is focused.
+                         o.txt_Anz.Text = "x"
+                         o.btn_Mail.PerformClick()
+                         Assert.Same(o.txt_Anz, o.ActiveControl)
                          o.txt_Anz.Text = "2"
                          o.txt_Vorname.Text = "Erika"
                          o.txt_Street.Text = "Hauptstr. 1"
@@ -169,7 +184,7 @@ Public Class DialogTests
                          o.txt_Name.Text = "Muster"
                          o.btn_Mail.PerformClick()
                          Assert.Same(o.txt_Email, o.ActiveControl)
-                         Assert.Equal({sLX_MSG(61, 1), sLX_MSG(51, 1), sLX_MSG(51, 1)}, Message_Titles())
+                         Assert.Equal({sLX_MSG(61, 1), sLX_MSG(51, 1), sLX_MSG(51, 1), sLX_MSG(51, 1)}, Message_Titles())
                          Assert.False(File.Exists(Path.Combine(sProfile, "order.ini")))
 
                          o.ComboBox_Country.SelectedItem = "Schweiz"

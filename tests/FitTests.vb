@@ -12,7 +12,7 @@ Public Class FitTests
         Return f.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
     End Function
 
-    Private Shared Sub Select_Fit(ByVal f As frm_rtol_main, ByVal sSize As String, ByVal sFit As String)
+    Friend Shared Sub Select_Fit(ByVal f As frm_rtol_main, ByVal sSize As String, ByVal sFit As String)
         Fits(f, sSize)
         f.LV_SelectFocus(f.ListView1, f.ListView1.Items.Cast(Of ListViewItem).First(Function(i) i.Text = sFit).Index, True)
     End Sub
@@ -69,6 +69,10 @@ Public Class FitTests
                  Assert.Equal("7,98600 mm", f.lbl_W_min.Text)
                  Assert.NotNull(f.PictureBox1.Image)
                  Assert.StartsWith(sLX_Main_Header_Label_Buttons(22) & "H7/g6: ", f.txt_Info.Text)
+                 ' The next drawing replaces this one and releases it.
+                 Dim oDrawing As Drawing.Image = f.PictureBox1.Image
+                 Select_Fit(f, "8", "H7/h6")
+                 Assert.Throws(Of ArgumentException)(Function() oDrawing.Width)
                  Program_Stop()
              End Sub)
     End Sub

@@ -41,6 +41,19 @@ Public Class StartTests
                  Assert.Equal("Fit and tolerance calculator", f.Text)
                  Assert.Equal("eng", Ini_Read("FitSelector/evtatro.ini")("language:"))
                  Program_Stop()
+
+                 ' A language file row with an empty text still loads.
+                 Dim sLanguageFile = Path.Combine(Application.StartupPath, "eng", "evtatro_eng.txt")
+                 Dim bLanguageFile = File.ReadAllBytes(sLanguageFile)
+                 Try
+                     File.WriteAllText(sLanguageFile, File.ReadAllText(sLanguageFile).Replace("3" & vbTab & "© LORMELIN", "3" & vbTab))
+                     f = Program_Start("en-US")
+                     Assert.Equal("", sLX_General(3))
+                     Assert.Equal("Fit and tolerance calculator", f.Text)
+                     Program_Stop()
+                 Finally
+                     File.WriteAllBytes(sLanguageFile, bLanguageFile)
+                 End Try
              End Sub)
     End Sub
 
