@@ -1,7 +1,7 @@
 Public Class V_Orderform1
 
     '------------------------------------------------------------------------------------------------(Form-Methoden)
-    Private Sub frm_basic_orderform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub V_Orderform1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ClientSize = New System.Drawing.Size(710, 595)
         lbl_KdNr.Visible = False
 

@@ -95,21 +95,21 @@ Partial Public Class frm_rtol_main
 
     Private Sub txt_Nennmass_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Nennmass.KeyPress
 
-        Dim tipSt As String = txt_Nennmass.Text
+        Dim sTxt As String = txt_Nennmass.Text
         Select Case Asc(e.KeyChar)
             Case 48 To 57 ' numerisch
             Case 8 ' backspace
 
             ' Only one decimal point is allowed.
             Case 46 ' Punkt
-                If InStr(tipSt, ".") Then
+                If InStr(sTxt, ".") Then
                     e.Handled = True
                 End If
 
             ' A comma is turned into a point, so Val, which only reads a point, gets the decimal
             ' part.
             Case 44 ' Komma
-                If InStr(tipSt, ".") <> 0 Then
+                If InStr(sTxt, ".") <> 0 Then
                     e.Handled = True
                 Else
                     e.KeyChar = "."

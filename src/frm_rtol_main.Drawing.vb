@@ -9,10 +9,10 @@ Partial Public Class frm_rtol_main
         Graf.Clear(Color.WhiteSmoke)
 
         Dim largestPen As New Pen(Color.Black, 2)
-        Dim pimg, iXTol As Integer
-        Dim iTopY, iBottomY, iHoleNullY, iHoleEsY As Integer
-        Dim iMinY, iMaxY, iTolMaxY As Integer
-        Dim iWellNullY, iWellEiY As Integer
+        Dim pimg, iHoleMidY As Integer
+        Dim iTopY, iBottomY, iNullY, iWellMidY As Integer
+        Dim iHoleMinY, iMaxY, iHoleMaxY As Integer
+        Dim iWellMinY, iWellMaxY As Integer
         Dim sAbm As String = "0"
 
         ' The width is split into seven equal columns. The zones fill columns 1, 3 and 5 and the
@@ -56,32 +56,32 @@ Partial Public Class frm_rtol_main
         ' px. A span of 0.054 gives lFaktor 54, or 5 px per thousandth, so a value 0.020 above
         ' dMinWDB maps to 300 - 20*5 = 200. The implicit Decimal-to-Integer conversion rounds to
         ' nearest, with halves going to the even number.
-        iHoleNullY = (iBottomY - ((dDNenn - dMinWDB) * 1000 * lYDimension))
+        iNullY = (iBottomY - ((dDNenn - dMinWDB) * 1000 * lYDimension))
 
-        iMinY = iBottomY - ((dB_min - dMinWDB) * 1000 * lYDimension)
-        iTolMaxY = iBottomY - ((dB_max - dMinWDB) * 1000 * lYDimension)
-        iXTol = Int((iTolMaxY + iMinY) / 2)
+        iHoleMinY = iBottomY - ((dB_min - dMinWDB) * 1000 * lYDimension)
+        iHoleMaxY = iBottomY - ((dB_max - dMinWDB) * 1000 * lYDimension)
+        iHoleMidY = Int((iHoleMaxY + iHoleMinY) / 2)
 
-        iWellNullY = iBottomY - ((dW_min - dMinWDB) * 1000 * lYDimension)
-        iWellEiY = iBottomY - ((dW_max - dMinWDB) * 1000 * lYDimension)
-        iHoleEsY = CInt((iWellEiY + iWellNullY) / 2)
+        iWellMinY = iBottomY - ((dW_min - dMinWDB) * 1000 * lYDimension)
+        iWellMaxY = iBottomY - ((dW_max - dMinWDB) * 1000 * lYDimension)
+        iWellMidY = CInt((iWellMaxY + iWellMinY) / 2)
 
 
         Dim rect1 As Rectangle
 
         ''Linker Kasten (Unten / Oben / Korrekt)
-        rect1 = New Rectangle(pimg, 0, pimg, iMinY)
+        rect1 = New Rectangle(pimg, 0, pimg, iHoleMinY)
 
         Using hBrush As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.BackwardDiagonal, Color.LightSteelBlue, Color.LightGray)
             Graf.FillRectangle(hBrush, rect1)
         End Using
 
-        Dim rect11 As New Rectangle(pimg, iMinY, pimg, iMaxY - iMinY)
+        Dim rect11 As New Rectangle(pimg, iHoleMinY, pimg, iMaxY - iHoleMinY)
         Using linGrBrush As New Drawing2D.LinearGradientBrush(rect11, Color.LightSteelBlue, Color.LightGray, Drawing2D.LinearGradientMode.Vertical)
             Graf.FillRectangle(linGrBrush, rect11)
         End Using
 
-        Graf.DrawLine(largestPen, pimg, iMinY, 2 * pimg, iMinY)
+        Graf.DrawLine(largestPen, pimg, iHoleMinY, 2 * pimg, iHoleMinY)
 
 
         If dB_EI > 0 Then
@@ -89,22 +89,22 @@ Partial Public Class frm_rtol_main
         Else
             sAbm = (dB_EI * 1000).ToString("0")
         End If
-        Graf.DrawString(sAbm & " (EI)", New Font("Arial", 6), System.Drawing.Brushes.Black, rect1.X, iMinY - 10)
+        Graf.DrawString(sAbm & " (EI)", New Font("Arial", 6), System.Drawing.Brushes.Black, rect1.X, iHoleMinY - 10)
 
 
         ' Mittlerer Kasten (Unten / Oben / Korrekt)
         Dim rect2 As Rectangle
-        rect2 = New Rectangle(3 * pimg, 0, pimg, iXTol)
+        rect2 = New Rectangle(3 * pimg, 0, pimg, iHoleMidY)
         Using hBrush As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.BackwardDiagonal, Color.LightSteelBlue, Color.LightGray)
             Graf.FillRectangle(hBrush, rect2)
         End Using
 
-        Dim rect21 As New Rectangle(3 * pimg, iXTol, pimg, iMaxY - iXTol)
+        Dim rect21 As New Rectangle(3 * pimg, iHoleMidY, pimg, iMaxY - iHoleMidY)
         Using linGrBrush As New Drawing2D.LinearGradientBrush(rect21, Color.LightSteelBlue, Color.LightGray, Drawing2D.LinearGradientMode.Vertical)
             Graf.FillRectangle(linGrBrush, rect21)
         End Using
 
-        Graf.DrawLine(largestPen, 3 * pimg, iXTol, 4 * pimg, iXTol)
+        Graf.DrawLine(largestPen, 3 * pimg, iHoleMidY, 4 * pimg, iHoleMidY)
 
         ' This is the midpoint of EI and ES. For EI 0 and ES 0.025 it is 12.5, shown as "+12.5".
         If dB_EI + ((dB_ES - dB_EI) / 2) > 0 Then
@@ -120,29 +120,29 @@ Partial Public Class frm_rtol_main
             sAbm = Mid(sAbm, 1, Len(sAbm) - 2)
         End If
 
-        Graf.DrawString(sAbm, New Font("Arial", 6), System.Drawing.Brushes.Black, rect2.X, iXTol - 10)
+        Graf.DrawString(sAbm, New Font("Arial", 6), System.Drawing.Brushes.Black, rect2.X, iHoleMidY - 10)
 
 
         ' Rechter Kasten (Unten / Oben / Korrekt)
         Dim rect3 As Rectangle
-        rect3 = New Rectangle(5 * pimg, 0, pimg, iTolMaxY)
+        rect3 = New Rectangle(5 * pimg, 0, pimg, iHoleMaxY)
         Using hBrush As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.BackwardDiagonal, Color.LightSteelBlue, Color.LightGray)
             Graf.FillRectangle(hBrush, rect3)
         End Using
 
-        Dim rect31 As New Rectangle(5 * pimg, iTolMaxY, pimg, iMaxY - iTolMaxY)
+        Dim rect31 As New Rectangle(5 * pimg, iHoleMaxY, pimg, iMaxY - iHoleMaxY)
         Using linGrBrush As New Drawing2D.LinearGradientBrush(rect31, Color.LightSteelBlue, Color.LightGray, Drawing2D.LinearGradientMode.Vertical)
             Graf.FillRectangle(linGrBrush, rect31)
         End Using
 
-        Graf.DrawLine(largestPen, 5 * pimg, iTolMaxY, 6 * pimg, iTolMaxY)
+        Graf.DrawLine(largestPen, 5 * pimg, iHoleMaxY, 6 * pimg, iHoleMaxY)
 
         If dB_ES > 0 Then
             sAbm = "+" & (dB_ES * 1000).ToString("0")
         Else
             sAbm = (dB_ES * 1000).ToString("0")
         End If
-        Graf.DrawString(sAbm & " (ES)", New Font("Arial", 6), System.Drawing.Brushes.Black, rect3.X, iTolMaxY - 10)
+        Graf.DrawString(sAbm & " (ES)", New Font("Arial", 6), System.Drawing.Brushes.Black, rect3.X, iHoleMaxY - 10)
 
         Dim i As Integer
 
@@ -153,8 +153,8 @@ Partial Public Class frm_rtol_main
         Next
 
 
-        ' Loch1
-        Dim rect08 As New Rectangle(pimg + Int(pimg / 2), iWellEiY, pimg, iMaxY - iWellEiY + 1)
+        ' Welle es
+        Dim rect08 As New Rectangle(pimg + Int(pimg / 2), iWellMaxY, pimg, iMaxY - iWellMaxY + 1)
         ' The height runs one pixel past iMaxY. The bottom edge from DrawRectangle then falls
         ' outside the bitmap, so the zone appears open at the bottom.
         Using linGrBrush As New Drawing2D.LinearGradientBrush(rect08, Color.White, Color.LightSteelBlue, Drawing2D.LinearGradientMode.Vertical)
@@ -167,10 +167,10 @@ Partial Public Class frm_rtol_main
         Else
             sAbm = (dW_es * 1000).ToString("0")
         End If
-        Graf.DrawString(sAbm & " (es)", New Font("Arial", 6), System.Drawing.Brushes.Black, rect08.X, iWellEiY)
+        Graf.DrawString(sAbm & " (es)", New Font("Arial", 6), System.Drawing.Brushes.Black, rect08.X, iWellMaxY)
 
-        'Loch El-M
-        Dim rect09 As New Rectangle(3 * pimg + Int(pimg / 2), iHoleEsY, pimg, iMaxY - iHoleEsY + 1)
+        'Welle Mitte
+        Dim rect09 As New Rectangle(3 * pimg + Int(pimg / 2), iWellMidY, pimg, iMaxY - iWellMidY + 1)
         Using linGrBrush As New Drawing2D.LinearGradientBrush(rect09, Color.White, Color.LightSteelBlue, Drawing2D.LinearGradientMode.Vertical)
             Graf.FillRectangle(linGrBrush, rect09)
         End Using
@@ -187,10 +187,10 @@ Partial Public Class frm_rtol_main
             sAbm = Mid(sAbm, 1, Len(sAbm) - 2)
         End If
 
-        Graf.DrawString(sAbm, New Font("Arial", 6), System.Drawing.Brushes.Black, rect09.X, iHoleEsY)
+        Graf.DrawString(sAbm, New Font("Arial", 6), System.Drawing.Brushes.Black, rect09.X, iWellMidY)
 
-        'Loch EI
-        Dim rect010 As New Rectangle(5 * pimg + Int(pimg / 2), iWellNullY, pimg, iMaxY - iWellNullY + 1)
+        'Welle ei
+        Dim rect010 As New Rectangle(5 * pimg + Int(pimg / 2), iWellMinY, pimg, iMaxY - iWellMinY + 1)
         Using linGrBrush As New Drawing2D.LinearGradientBrush(rect010, Color.White, Color.LightSteelBlue, Drawing2D.LinearGradientMode.Vertical)
             Graf.FillRectangle(linGrBrush, rect010)
         End Using
@@ -201,18 +201,18 @@ Partial Public Class frm_rtol_main
         Else
             sAbm = (dW_ei * 1000).ToString("0")
         End If
-        Graf.DrawString(sAbm & " (ei)", New Font("Arial", 6), System.Drawing.Brushes.Black, rect010.X, iWellNullY)
+        Graf.DrawString(sAbm & " (ei)", New Font("Arial", 6), System.Drawing.Brushes.Black, rect010.X, iWellMinY)
 
         Dim rect011 As Rectangle
 
         ' Grundabmaß anzeigen
-        Using PenShaftDash As New Pen(Color.Red, 1)
-            PenShaftDash.DashStyle = Drawing2D.DashStyle.DashDot
-            Graf.DrawLine(PenShaftDash, 20, iHoleNullY, PictureBox1.Width - 20, iHoleNullY)
+        Using PenNullDash As New Pen(Color.Red, 1)
+            PenNullDash.DashStyle = Drawing2D.DashStyle.DashDot
+            Graf.DrawLine(PenNullDash, 20, iNullY, PictureBox1.Width - 20, iNullY)
         End Using
 
-        Graf.DrawString("0", New System.Drawing.Font("Arial", 9), System.Drawing.Brushes.Black, 10, iHoleNullY - 7)
-        Graf.DrawString("0", New System.Drawing.Font("Arial", 9), System.Drawing.Brushes.Black, PictureBox1.Width - 20, iHoleNullY - 7)
+        Graf.DrawString("0", New System.Drawing.Font("Arial", 9), System.Drawing.Brushes.Black, 10, iNullY - 7)
+        Graf.DrawString("0", New System.Drawing.Font("Arial", 9), System.Drawing.Brushes.Black, PictureBox1.Width - 20, iNullY - 7)
 
         Graf.DrawString("(" & sLX_GFX_Label(6) & ")", New Font("Arial", 7), System.Drawing.Brushes.Black, 1, PictureBox1.Height - 15)
 

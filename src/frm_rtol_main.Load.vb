@@ -142,8 +142,8 @@ Partial Public Class frm_rtol_main
         iBPM_Anz = 0
         iBPM_Abschnitte = Val(sDB_Field(0, 0))
         For i As Integer = 0 To iBPM_Abschnitte - 1
-            Dim xy As Integer = Val(Trim(sDB_Field(2 + i * 28, 0))) - 1
-            For j As Integer = 0 To xy
+            Dim iLastClass As Integer = Val(Trim(sDB_Field(2 + i * 28, 0))) - 1
+            For j As Integer = 0 To iLastClass
                 ' Numbering starts at 1 and runs on across all sections, so index 0 is never
                 ' filled.
                 iBPM_Anz += 1
@@ -173,8 +173,8 @@ Partial Public Class frm_rtol_main
         iWPM_Anz = 0
         iWPM_Abschnitte = Val(sDB_Field(0, 0))
         For i As Integer = 0 To iWPM_Abschnitte - 1
-            Dim xy As Integer = Val(Trim(sDB_Field(2 + i * 28, 0))) - 1
-            For j As Integer = 0 To xy
+            Dim iLastClass As Integer = Val(Trim(sDB_Field(2 + i * 28, 0))) - 1
+            For j As Integer = 0 To iLastClass
                 iWPM_Anz += 1
                 sWPM(iWPM_Anz) = Trim(sDB_Field(3 + i * 28, 2 * j))
 

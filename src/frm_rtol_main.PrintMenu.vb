@@ -50,7 +50,7 @@ Partial Public Class frm_rtol_main
             g.DrawRectangle(Pens.Black, rect1)
             '--------------------------------
 
-            ' Box Wave
+            ' Box Shaft
             Dim rect2 As New Rectangle(e.MarginBounds.Left + pw, e.MarginBounds.Top + 170, e.MarginBounds.Width - pw, 330)
             g.DrawRectangle(Pens.Black, rect2)
             '--------------------------------
@@ -132,10 +132,10 @@ Partial Public Class frm_rtol_main
             End Using
             '--------------------------------
             Using G_Font_B As New Font("Arial", 24, FontStyle.Bold)
-                'Bohrling
+                'Bohrung
                 text = lbl_B_Nennmass.Text
-                ' h is reused here as the drawn width of the bore's nominal size. The fit text at
-                ' 133 starts right after it on the same line.
+                ' h is reused here as the drawn width of the bore's nominal size. The fit text
+                ' starts right after it on the same line.
                 h = g.MeasureString(text, G_Font_B).Width
                 pos_B = (e.MarginBounds.Left + CInt((pw - h) / 2))
                 g.DrawString(text, G_Font_B, Brushes.Black, pos_B, e.MarginBounds.Top + 225)
@@ -148,14 +148,14 @@ Partial Public Class frm_rtol_main
             End Using
             '--------------------------------
             Using G_Font_D As New Font("Arial", 14, FontStyle.Regular)
-                'Bohrling
+                'Bohrung
                 text = lbl_B_Passung.Text
                 g.DrawString(text, G_Font_D, Brushes.Black, pos_B + h, e.MarginBounds.Top + 225)
 
                 'Welle
                 text = lbl_W_Passung.Text
                 ' The shaft fit text is placed 18 units lower than the nominal size, while the
-                ' bore fit text at 133 stays on the nominal size's own line.
+                ' bore fit text stays on the nominal size's own line.
                 g.DrawString(text, G_Font_D, Brushes.Black, pos_W + w, e.MarginBounds.Top + 243)
             End Using
             '--------------------------------
@@ -163,84 +163,84 @@ Partial Public Class frm_rtol_main
             '''''''' Daten aus Listview1 werden gedruckt
             'Horizontale Variable für Zeichenpositionierung
             Dim vert_start As Integer = 290
-            Dim hor_welle_pos1 As Integer = 25
-            Dim hor_welle_pos2 As Integer = 190
+            Dim hor_bohrung_pos1 As Integer = 25
+            Dim hor_bohrung_pos2 As Integer = 190
             ' The right-hand columns are shifted by pw so they start inside the shaft box. They
             ' share the same inner offsets, 25 and 190, as the left side.
-            Dim hor_bohrung_pos1 As Integer = pw + hor_welle_pos1
-            Dim hor_bohrung_pos2 As Integer = pw + hor_welle_pos2
+            Dim hor_welle_pos1 As Integer = pw + hor_bohrung_pos1
+            Dim hor_welle_pos2 As Integer = pw + hor_bohrung_pos2
             Using G_Font_LV As New Font("Arial", 10, FontStyle.Regular)
                 'Kopfdaten Bohrung
                 text = Xlbl_B_Tol.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start)
                 text = lbl_B_Tol.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start)
 
                 text = Xlbl_B_ES.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 40)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 40)
                 text = lbl_B_ES.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 40)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 40)
 
                 text = Xlbl_B_EI.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 60)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 60)
                 text = lbl_B_EI.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 60)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 60)
 
                 text = Xlbl_B_max.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 100)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 100)
                 text = lbl_B_max.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 100)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 100)
 
                 text = Xlbl_B_min.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 120)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 120)
                 text = lbl_B_min.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 120)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 120)
 
                 text = Xlbl_B_Mittel.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 160)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 160)
                 text = lbl_B_Mittel.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 160)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 160)
 
                 text = Xlbl_B_Tol2.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 180)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 180)
                 text = lbl_B_Tol2.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 180)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 180)
 
                 'Kopfdaten Welle
                 text = Xlbl_W_Tol.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start)
                 text = lbl_W_Tol.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start)
 
                 text = Xlbl_W_es.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 40)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 40)
                 text = lbl_W_es.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 40)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 40)
 
                 text = Xlbl_W_ei.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 60)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 60)
                 text = lbl_W_ei.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 60)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 60)
 
                 text = Xlbl_W_max.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 100)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 100)
                 text = lbl_W_max.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 100)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 100)
 
                 text = Xlbl_W_min.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 120)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 120)
                 text = lbl_W_min.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 120)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 120)
 
                 text = Xlbl_W_Mittel.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 160)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 160)
                 text = lbl_W_Mittel.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 160)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 160)
 
                 text = Xlbl_W_Tol2.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 180)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 180)
                 text = lbl_W_Tol2.Text
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 180)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 180)
 
                 'Daten aus LV1 zum Drucken auslesen
 
@@ -256,26 +256,26 @@ Partial Public Class frm_rtol_main
 
 
                 text = ListView1.Columns(1).Text & ":"
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 230)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 230)
                 ' The selected row must have at least five subitems, since indices 1 to 4 are
                 ' read. Each value is printed with " mm" appended.
                 text = lvItem.SubItems(1).Text & " mm"
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 230)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 230)
 
                 text = ListView1.Columns(2).Text & ":"
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 250)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 250)
                 text = lvItem.SubItems(2).Text & " mm"
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 250)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 250)
 
                 text = ListView1.Columns(3).Text & ":"
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 270)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 270)
                 text = lvItem.SubItems(3).Text & " mm"
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 270)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 270)
 
                 text = ListView1.Columns(4).Text & ":"
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos1, e.MarginBounds.Top + vert_start + 290)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos1, e.MarginBounds.Top + vert_start + 290)
                 text = lvItem.SubItems(4).Text & " mm"
-                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_welle_pos2, e.MarginBounds.Top + vert_start + 290)
+                g.DrawString(text, G_Font_LV, Brushes.Black, e.MarginBounds.Left + hor_bohrung_pos2, e.MarginBounds.Top + vert_start + 290)
             End Using
 
     End Sub

@@ -7,7 +7,7 @@ Imports System.Security.AccessControl
 
 Module mdl_evtatro_ini
 
-    Public sXXX_Version As String
+    Public sVersionIni As String
     Public sSerialNoIni As String
     Public sTStamp As String
     Public lRuns As Long
@@ -44,7 +44,7 @@ Module mdl_evtatro_ini
         ' load or save.
         Call DB_Load(sFName, vbTab)
 
-        sXXX_Version = sDB_Field(0, 1)
+        sVersionIni = sDB_Field(0, 1)
         sSerialNoIni = sDB_Field(1, 1)
         sTStamp = sDB_Field(2, 1)
         lRuns = CLng(Val(sDB_Field(3, 1)))
