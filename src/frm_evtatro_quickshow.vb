@@ -103,11 +103,9 @@ Public Class frm_evtatro_quickshow
 
 
     Private Sub Fill_Combo_P()
-        Dim comboPM As ComboBox
         Dim i As Integer
 
-        comboPM = ComboBox_P
-        comboPM.Items.Clear()
+        ComboBox_P.Items.Clear()
 
         Select Case iQ_BW
 
@@ -118,16 +116,16 @@ Public Class frm_evtatro_quickshow
                 Xlbl_EI.Text = sLX_Main_Header_Label_Buttons(15) & ":"
 
                 For i = 1 To iBPM_Anz
-                    comboPM.Items.Add(sBPM(i))
+                    ComboBox_P.Items.Add(sBPM(i))
                 Next
 
                 If iQ_B_Index = 0 Then
-                    comboPM.SelectedItem = "H7"
+                    ComboBox_P.SelectedItem = "H7"
                 Else
-                    comboPM.SelectedItem = sBPM(iQ_B_Index)
+                    ComboBox_P.SelectedItem = sBPM(iQ_B_Index)
                 End If
 
-                iQ_BW_ComboPointer = comboPM.SelectedIndex
+                iQ_BW_ComboPointer = ComboBox_P.SelectedIndex
 
             Case 2
                 Xlbl_Head.Text = sLX_QI(5)
@@ -136,22 +134,20 @@ Public Class frm_evtatro_quickshow
                 Xlbl_EI.Text = sLX_Main_Header_Label_Buttons(21) & ":"
 
                 For i = 1 To iWPM_Anz
-                    comboPM.Items.Add(sWPM(i))
+                    ComboBox_P.Items.Add(sWPM(i))
                 Next
 
                 If iQ_W_Index = 0 Then
-                    comboPM.SelectedItem = "h6"
+                    ComboBox_P.SelectedItem = "h6"
                 Else
-                    comboPM.SelectedItem = sWPM(iQ_W_Index)
+                    ComboBox_P.SelectedItem = sWPM(iQ_W_Index)
                 End If
 
-                iQ_BW_ComboPointer = comboPM.SelectedIndex
+                iQ_BW_ComboPointer = ComboBox_P.SelectedIndex
 
         End Select
 
-        comboPM.Sorted = True
-
-        comboPM = Nothing
+        ComboBox_P.Sorted = True
 
     End Sub
 
@@ -316,9 +312,6 @@ Public Class frm_evtatro_quickshow
 
 
     Private Sub ComboBox_P_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox_P.KeyPress
-        Dim iChar As Integer
-
-        iChar = Asc(e.KeyChar)
         ' Every key is swallowed, so the fit can only be changed by picking from the list.
         e.Handled = True
 

@@ -63,7 +63,7 @@ Public Class frm_evtatro_tolerancecalc
                 ' Each later test overrides the earlier ones, so the thresholds must stay in
                 ' rising order. Example: 100 mm passes the 30 test but not the 120 test, so it
                 ' lands in zone 4.
-                If CDec (dTolC_Length) >= 0.5 Then iTCT_Zone = 1
+                If dTolC_Length >= 0.5 Then iTCT_Zone = 1
                 If dTolC_Length > 3 Then iTCT_Zone = 2
                 If dTolC_Length > 6 Then iTCT_Zone = 3
                 If dTolC_Length > 30 Then iTCT_Zone = 4
@@ -94,7 +94,7 @@ Public Class frm_evtatro_tolerancecalc
             Case 2 'Radiusmaß
                 dTolC_Radius = CDec(Val(TextBox_Input2.Text))
                 iTCT_Zone = 0
-                If CDec (dTolC_Radius) >= 0.5 Then iTCT_Zone = 1
+                If dTolC_Radius >= 0.5 Then iTCT_Zone = 1
                 If dTolC_Radius > 3 Then iTCT_Zone = 2
                 ' There is no upper limit here: every radius above 6 uses zone 3, and only values
                 ' below 0.5 are rejected.

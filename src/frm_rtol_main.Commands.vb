@@ -139,9 +139,7 @@ Partial Public Class frm_rtol_main
             .AutoSizeMode = AutoSizeMode.GrowOnly
             .Document = Me.PrintDocument1
 
-            If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-
-            End If
+            .ShowDialog()
 
         End With
 
@@ -259,7 +257,6 @@ Partial Public Class frm_rtol_main
         Dim m As Integer
         Dim n As Integer
 
-        sVC_Content = ""
         sVC_Content = WebBrowser1.DocumentText
 
         iVC_StartPos = 0

@@ -278,12 +278,8 @@ Partial Public Class frm_rtol_main
         ' The first tick runs at whatever interval the timer was given before. From then on it
         ' fires once per second.
         Timer1.Interval = 1000
-        Dim d As String
-        Dim t As String
-        d = Now.ToLongDateString
-        t = Now.ToLongTimeString
-        ToolStripStatusLabel1.Text = d
-        ToolStripStatusLabel2.Text = t
+        ToolStripStatusLabel1.Text = Now.ToLongDateString
+        ToolStripStatusLabel2.Text = Now.ToLongTimeString
 
         ' The label toggles only while its colour equals Firebrick or Red. Any other starting
         ' colour is left unchanged, so it must start as one of these two for the blinking to

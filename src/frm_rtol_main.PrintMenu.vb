@@ -42,7 +42,7 @@ Partial Public Class frm_rtol_main
             '--------------------------------
 
             ' Box Hole
-            pw = (CInt(e.MarginBounds.Width) / 2)
+            pw = e.MarginBounds.Width / 2
             ' pw is half the margin width, rounded when it is stored as an Integer (651 / 2 =
             ' 325.5 is stored as 326). The shaft box uses Width - pw, so the two boxes always fill
             ' the full width together.

@@ -94,15 +94,4 @@ Partial Public Class frm_rtol_main
     ''' </summary>
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
 
-    ''' <summary>
-    ''' A Point is a value type, so this starts as (0, 0) rather than Nothing, and reading it before
-    ''' any assignment gives the origin instead of failing.
-    ''' </summary>
-    Private pictureLocation As Point
-    ''' <summary>
-    ''' This field is Nothing until an instance is assigned, so calling Start, Stop or Elapsed on it
-    ''' before then throws a NullReferenceException.
-    ''' </summary>
-    Private oTime As Stopwatch
-
 End Class

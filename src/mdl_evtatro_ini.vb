@@ -17,17 +17,11 @@ Module mdl_evtatro_ini
 
     Sub Check_Culture()
 
-        Dim ci As System.Globalization.CultureInfo
-        Dim s2 As String
-
         ' Only the first two letters of the culture name count, so "de-DE" and "de-AT" both give
         ' "ger"; any other culture gives "eng".
-        ci = System.Globalization.CultureInfo.CurrentCulture
+        sCultureLanguage = CultureInfo.CurrentCulture.ToString
 
-        sCultureLanguage = ci.ToString
-        s2 = sCultureLanguage.Substring(0, 2)
-
-        If s2 = "de" Then
+        If sCultureLanguage.Substring(0, 2) = "de" Then
             sLanguage = "ger"
         Else
             sLanguage = "eng"
@@ -61,9 +55,6 @@ Module mdl_evtatro_ini
 
     End Sub
     Sub Ini_Save(ByVal sFName As String)
-        Dim b As Boolean
-
-        b = True
 
         sDB_Field(0, 0) = "evtatro-version:"
         ' Always stores the running program's version, not the value read by Ini_Load.
@@ -79,14 +70,12 @@ Module mdl_evtatro_ini
         sDB_Field(3, 1) = lRuns.ToString
 
         sDB_Field(4, 0) = "language:"
-        sDB_Field(4, 1) = CStr(sLanguage)
+        sDB_Field(4, 1) = sLanguage
 
         sDB_Field(5, 0) = "updatecheck:"
         If bSetAutoUpdateCheck = False Then
-            bSetAutoUpdateCheck = False
             sDB_Field(5, 1) = "0"
-        ElseIf bSetAutoUpdateCheck = b Then
-            bSetAutoUpdateCheck = True
+        ElseIf bSetAutoUpdateCheck = True Then
             sDB_Field(5, 1) = "1"
         End If
 
@@ -372,16 +361,8 @@ Lab_00:
 
         Dim a As Integer
 
-        Dim s(5) As String
-        s(0) = Application.StartupPath
-        s(1) = "\"
-        s(2) = sLanguage
-        s(3) = "\evtatro_"
-        s(4) = sLanguage
-        s(5) = ".txt"
-
         ' Builds <startup folder>\<lang>\evtatro_<lang>.txt, e.g. ...\ger\evtatro_ger.txt.
-        sFName = String.Concat(s)
+        sFName = Application.StartupPath & "\" & sLanguage & "\evtatro_" & sLanguage & ".txt"
 
         Call DB_Load(sFName, vbTab)
         For i = 0 To iDB_Field_ZeilenCount
@@ -560,7 +541,6 @@ Lab_00:
         iTolInfoCount = iDB_Field_ZeilenCount - 1
 
         Dim i, i1 As Integer
-        Dim sTitel As String
 
         For i = 0 To iTolInfoCount
             For i1 = 0 To 3
@@ -570,7 +550,6 @@ Lab_00:
                 End If
             Next
         Next
-        sTitel = sTolInfo(iTolInfoCount, 1)
 
     End Sub
     Sub TolInfoSave()
