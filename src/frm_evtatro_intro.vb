@@ -36,8 +36,7 @@ Public Class frm_evtatro_intro
         lbl_RegInfo.Text = sLX_General(5)
         lbl_Shareware.Text = sLX_Main_ToolBar(3)
         lbl_Copyright.Text = sLX_General(3)
-        ' The version number is fixed here and replaces the designer text.
-        lbl_Version.Text = sLX_General(2) & "3.1"
+        lbl_Version.Text = sLX_General(2) & Application.ProductVersion
     End Sub
 
 End Class

@@ -257,7 +257,7 @@ Public Class DialogTests
                  Dialog_Run(Of frm_evtatro_intro)(Sub() f.ms_Help_Intro.PerformClick(),
                      Sub(i)
                          Assert.True(i.lbl_Shareware.Visible)
-                         Assert.Equal(sLX_General(2) & "3.1", i.lbl_Version.Text)
+                         Assert.StartsWith(sLX_General(2), i.lbl_Version.Text)
                          Click(i)
                          Assert.False(i.Visible)
                      End Sub)
