@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Reflection
 
-''' <summary>Issue 5: the dialogs started from the main window's menu, and the trial expiry.</summary>
+''' <summary>The dialogs started from the main window's menu, and the trial expiry.</summary>
 Public Class DialogTests
 
     Private Shared Sub Click(ByVal c As Control)

@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Drawing.Printing
 
-''' <summary>Issue 4: the fit list, the pairing details, copy, print preview and the quick info.</summary>
+''' <summary>The fit list, the pairing details, copy, print preview and the quick info.</summary>
 Public Class FitTests
 
     Private Shared Function Fits(ByVal f As frm_rtol_main, ByVal sSize As String) As List(Of String)

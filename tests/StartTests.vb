@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-''' <summary>Issue 3: the start on a fresh profile, in German and in English.</summary>
+''' <summary>The start on a fresh profile, in German and in English.</summary>
 Public Class StartTests
 
     <Fact>
